@@ -80,7 +80,7 @@ ErrorHandler:
 		End If
 		
 		If zi < 0 Then
-			MsgBox("Please select source archive first", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "ZIP mananger")
+			MsgBox("Please select source archive first", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "ZIP manager")
 			Exit Sub
 		End If
 		

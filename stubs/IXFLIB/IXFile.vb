@@ -80,6 +80,10 @@ Public Class IXFile
         Attempt(FailureType.FailureClose, Sub() stream?.Close())
     End Sub
 
+    Public Sub DeleteFile(ByVal name As String)
+        Attempt(FailureType.FailureFSO, Sub() File.Delete(name))
+    End Sub
+
     Public Sub SetActiveBufferSize(ByVal size As Integer)
         ' The file stream keeps its own buffer, which has no page size to set.
     End Sub
