@@ -26,6 +26,8 @@ Public Class Answers
                 Messages.Add(box.Text & ": " & text.GetValue(box))
                 box.Close()
             Else
+                ' Mono's dialog accepts no file while the folder it shows is gone: its Personal button shows the home folder first.
+                Click(box.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).First(Function(c) c.Text = "Personal"))
                 box.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = paths.Dequeue()
                 CType(box.AcceptButton, Button).PerformClick()
             End If
@@ -33,8 +35,8 @@ Public Class Answers
     End Sub
 
     ''' <summary>Raises the button's Click event, as a click on a shown form would.</summary>
-    Public Shared Sub Click(ByVal button As Button)
-        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+    Public Shared Sub Click(ByVal button As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
