@@ -67,6 +67,11 @@ Public Class ZipTests
         Dim form As ZIP.ZIP = Loaded()
         Assert.Equal({"a.txt", "b.txt", "c.txt"}, Listed(form))
         Assert.Equal(File.ReadAllBytes(Path.Combine(folder, "abc.zip")), File.ReadAllBytes(ZIP.core.filename))
+        ' a name that is not ASCII is stored in UTF-8
+        Using New Answers(Archive("utf8.zip", False, "déjà vu.txt"))
+            Answers.Click(form.Select1)
+        End Using
+        Assert.Equal({"déjà vu.txt"}, Listed(form))
     End Sub
 
     <Fact>

@@ -89,6 +89,8 @@ Module core
             ReDim central(length - 1)
             ixf.GetByte(central, length, position)
             ixf.GetText(name, BitConverter.ToUInt16(central, 28), position + 46, IXFLIB.TextFormat.FormatFixedLength)
+            ' flag bit 11: the name is in UTF-8
+            If (BitConverter.ToUInt16(central, 8) And &H800) <> 0 Then name = System.Text.Encoding.UTF8.GetString(central, 46, BitConverter.ToUInt16(central, 28))
             position = position + length
 
             ' local record: 30 bytes, the name, the extra field, the stored data, and a data
