@@ -6,7 +6,7 @@ Partial Public Class Intro
 
 	Private Sub Intro_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		On Error GoTo ErrHandler
-		filename = System.Windows.Forms.Application.StartupPath + "\intro" + ".dat"
+		filename = System.Windows.Forms.Application.StartupPath + "\intro.dat"
 		ixf = New IXFLIB.IXFile
 		ixf.SetLicenseKey("YOUR-LICENSE-KEY")
 		ixf.Initialize(IXFLIB.ModeOfOperation.modeOfOperationCompatibility, 16384)
@@ -18,7 +18,7 @@ Partial Public Class Intro
 			For i = 1 To numberofsets
 				' List entry i-1 shows set i, and Load1 passes the zero-based list index to
 				' ReadData.
-				Select1.Items.Add(("SET #" & i))
+				Select1.Items.Add("SET #" & i)
 			Next
 			Load1.Enabled = True
 		Else
@@ -65,9 +65,8 @@ ErrHandler:
 
 	Private Sub SaveNew1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SaveNew1.Click
 		' Unlike Save1, this passes -1 rather than the loaded set number.
-		Dim number As Integer = -1
 		If GetFields() <> 0 Then Exit Sub
-		SaveData(number)
+		SaveData(-1)
 		SetFields()
 		Exit Sub
 	End Sub
